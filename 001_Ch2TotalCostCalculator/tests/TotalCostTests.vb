@@ -1,0 +1,52 @@
+Public Class TotalCostTests
+
+    ' ***JOBS, THROUGH THE FORM AS THE PROGRAM SHOWS IT***
+
+    <Fact>
+    Public Sub TotalCostButtonShowsFixedPlusQuantityTimesUnitCost()
+        Using frm As New frmTCC
+            frm.Show()
+            frm.Controls("txtFC").Text = "100"
+            frm.Controls("txtQ").Text = "20"
+            frm.Controls("txtVC").Text = "2.5"
+            CType(frm.Controls("btnTC"), Button).PerformClick()
+            Assert.Equal("150.0", frm.Controls("lblTC").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BadValueShowsMessageThenSelectsAndFocusesItsField()
+        Using frm As New frmTCC
+            frm.Show()
+            frm.Controls("txtFC").Text = "100"
+            frm.Controls("txtQ").Text = "0"
+            frm.Controls("txtVC").Text = "2.5"
+            Dim strCaption As String = Nothing
+            ClickThrough(frm, "btnTC", Sub(frmBox)
+                                           strCaption = frmBox.Text
+                                           frmBox.Close()
+                                       End Sub)
+            Assert.Equal("Total Cost", strCaption)
+            Dim txtQ = CType(frm.Controls("txtQ"), TextBox)
+            Assert.True(txtQ.Focused)
+            Assert.Equal(txtQ.Text.Length, txtQ.SelectionLength)
+        End Using
+    End Sub
+
+    ' ***RULES THAT THE INPUT CHECK RESTS ON***
+
+    <Theory>
+    <InlineData(-1, 20, 2.5, "FixedCost")>
+    <InlineData(100, 0, 2.5, "Quantity")>
+    <InlineData(100, 20, 0, "VariableCost")>
+    Public Sub BadValueThrowsNamingItsField(ByVal intFC As Integer, ByVal intQ As Integer, _
+                                            ByVal dblVC As Double, ByVal strField As String)
+        Dim ex = Assert.Throws(Of MyException)(Function() New TotalCost(intFC, intQ, CDec(dblVC)))
+        Assert.Equal(strField, CStr(ex.ProblemField))
+    End Sub
+
+    <Fact>
+    Public Sub ZeroFixedCostIsAccepted()
+        Assert.Equal(50D, New TotalCost(0, 20, 2.5D).Total)
+    End Sub
+End Class
