@@ -9,7 +9,7 @@ Public Class TotalCostTests
             frm.Controls("txtFC").Text = "100"
             frm.Controls("txtQ").Text = "20"
             frm.Controls("txtVC").Text = "2.5"
-            CType(frm.Controls("btnTC"), Button).PerformClick()
+            Click(frm, "btnTC")
             Assert.Equal("150.0", frm.Controls("lblTC").Text)
         End Using
     End Sub

@@ -19,10 +19,6 @@ Public Class ProfitTests
         Return frm
     End Function
 
-    Private Shared Sub Click(ByVal frm As Form, ByVal strButton As String)
-        CType(frm.Controls(strButton), Button).PerformClick()
-    End Sub
-
     ' ***JOBS, THROUGH THE FORMS AS THE PROGRAM SHOWS THEM***
 
     <Fact>

@@ -1,7 +1,14 @@
 ''' <summary>
-''' Clicks a button that opens a modal window, and hands that window to the test once it is up.
+''' Clicks a form's buttons as a user would, also one that opens a modal window.
 ''' </summary>
-Public Module ModalWindow
+Public Module Clicks
+    Public Sub Click(ByVal frm As Form, ByVal strButton As String)
+        CType(frm.Controls(strButton), Button).PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Hands the modal window that the button opens to onOpen, once it is up.
+    ''' </summary>
     Public Sub ClickThrough(ByVal frm As Form, ByVal strButton As String, _
                             ByVal onOpen As Action(Of Form))
         ' The timer ticks inside the modal window's own message loop.
@@ -15,7 +22,7 @@ Public Module ModalWindow
                     End If
                 End Sub
             tmr.Start()
-            CType(frm.Controls(strButton), Button).PerformClick()
+            Click(frm, strButton)
         End Using
     End Sub
 End Module
