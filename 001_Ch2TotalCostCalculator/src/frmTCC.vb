@@ -13,7 +13,7 @@ Public Class frmTCC
     Private MyTC As TotalCost
 
     Private Sub btnTC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTC.Click
-        ' Only MyException is caught; conversion failures from CInt or CDec propagate.
+        ' MyException names its field; a value that cannot be converted only shows its message.
         Try
             ' CInt rounds, so "0.4" becomes 0 and fails as a non-positive quantity.
             MyTC = New TotalCost(CInt(txtFC.Text), _
@@ -46,6 +46,12 @@ Public Class frmTCC
                         .Focus()
                     End With
             End Select
+
+        Catch err As Exception When TypeOf err Is InvalidCastException _
+                             OrElse TypeOf err Is OverflowException
+            ' Blank, non-numeric or out-of-range text.
+            MessageBox.Show(err.Message, _
+                            "Total Cost")
         Finally
         End Try
 

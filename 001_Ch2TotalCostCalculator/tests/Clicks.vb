@@ -25,4 +25,16 @@ Public Module Clicks
             Click(frm, strButton)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Clicks a button that brings up a message box, closes the box and returns its caption.
+    ''' </summary>
+    Public Function MessageCaption(ByVal frm As Form, ByVal strButton As String) As String
+        Dim strCaption As String = Nothing
+        ClickThrough(frm, strButton, Sub(frmBox)
+                                         strCaption = frmBox.Text
+                                         frmBox.Close()
+                                     End Sub)
+        Return strCaption
+    End Function
 End Module

@@ -21,15 +21,15 @@ Public Class TotalCostTests
             frm.Controls("txtFC").Text = "100"
             frm.Controls("txtQ").Text = "0"
             frm.Controls("txtVC").Text = "2.5"
-            Dim strCaption As String = Nothing
-            ClickThrough(frm, "btnTC", Sub(frmBox)
-                                           strCaption = frmBox.Text
-                                           frmBox.Close()
-                                       End Sub)
-            Assert.Equal("Total Cost", strCaption)
+            Assert.Equal("Total Cost", MessageCaption(frm, "btnTC"))
             Dim txtQ = CType(frm.Controls("txtQ"), TextBox)
             Assert.True(txtQ.Focused)
             Assert.Equal(txtQ.Text.Length, txtQ.SelectionLength)
+            ' Text that does not convert shows its message too, instead of throwing.
+            For Each strBad In {"", "99999999999"}
+                txtQ.Text = strBad
+                Assert.Equal("Total Cost", MessageCaption(frm, "btnTC"))
+            Next
         End Using
     End Sub
 

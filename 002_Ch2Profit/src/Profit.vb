@@ -24,13 +24,13 @@ Public Class Profit
             Return mdecPrice
         End Get
         Set(ByVal Value As Decimal)
-            mdecPrice = Value
             ' The value is checked against the stored VariableCost, so that must be set first.
             ' Equal values fail: cost 5 with price 5 is rejected.
-            If mdecPrice <= VariableCost Then
+            If Value <= VariableCost Then
                 Throw New MyException _
                 ("Price must exceed variable cost.", "Price")
             End If
+            mdecPrice = Value
         End Set
     End Property
 

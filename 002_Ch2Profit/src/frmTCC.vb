@@ -80,6 +80,10 @@ Public Class frmTCC
                         .Focus()
                     End With
             End Select
+        Catch ex As Exception When TypeOf ex Is InvalidCastException _
+                            OrElse TypeOf ex Is OverflowException
+            ' Blank, non-numeric or out-of-range text names no field, so only its message shows.
+            MessageBox.Show(ex.Message, "Total Cost")
         Finally
         End Try
     End Sub
@@ -97,8 +101,8 @@ Public Class frmTCC
     End Sub
 
     Private Sub btnProfits_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProfits.Click
-        ' Needs a Totals click that succeeded first, because MyTC stays Nothing until then.
-        lblProfit.Text = CStr(MyTC.Profit)
+        ' Shows no profit until a Totals click has succeeded, because MyTC stays Nothing until then.
+        If MyTC IsNot Nothing Then lblProfit.Text = CStr(MyTC.Profit)
         ' The total is shared and grows with each successful Totals click. The same input entered
         ' twice counts twice, so a profit of 400 gives 800.
         lblCumProfit.Text = CStr(Profit.TotalProfit)
@@ -112,5 +116,6 @@ Public Class frmTCC
         Dim ProfitSummary As New frmProfits
         ' ShowDialog keeps this form unusable until the summary window closes.
         ProfitSummary.ShowDialog()
+        ProfitSummary.Dispose()
     End Sub
 End Class

@@ -33,6 +33,10 @@ Public Class ProfitTests
     <Fact>
     Public Sub ProfitsShowsLastProfitAndRunningTotal()
         Using frm = ShownWith("1000", "200", "5", "12")
+            ' Before any Totals there is no profit to show yet.
+            Click(frm, "btnProfits")
+            Assert.Equal("", frm.Controls("lblProfit").Text)
+            Assert.Equal("0", frm.Controls("lblCumProfit").Text)
             Click(frm, "btnTotals")
             Click(frm, "btnProfits")
             Assert.Equal("400", frm.Controls("lblProfit").Text)
@@ -47,16 +51,16 @@ Public Class ProfitTests
     <Fact>
     Public Sub BadValueShowsMessageThenSelectsAndFocusesItsField()
         Using frm = ShownWith("1000", "200", "5", "5")
-            Dim strCaption As String = Nothing
-            ClickThrough(frm, "btnTotals", Sub(frmBox)
-                                               strCaption = frmBox.Text
-                                               frmBox.Close()
-                                           End Sub)
-            Assert.Equal("Total Cost", strCaption)
+            Assert.Equal("Total Cost", MessageCaption(frm, "btnTotals"))
             Dim txtPrice = CType(frm.Controls("txtPrice"), TextBox)
             Assert.True(txtPrice.Focused)
             Assert.Equal(txtPrice.Text.Length, txtPrice.SelectionLength)
             Assert.Equal("", frm.Controls("lblTC").Text)
+            ' Text that does not convert shows its message too, instead of throwing.
+            For Each strBad In {"", "99999999999"}
+                frm.Controls("txtQ").Text = strBad
+                Assert.Equal("Total Cost", MessageCaption(frm, "btnTotals"))
+            Next
         End Using
     End Sub
 
